@@ -28,8 +28,8 @@ Public Class frmStart
     Private Sub cmdRuntime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRuntime.Click
         'Microsoft AccessRuntime 2013 (32-bit) installieren
         Try
-            sApplPfad = CurDir()
-            ' CurDir ends with a backslash only at a drive root, so "D:\" stays as it is and
+            sApplPfad = My.Application.Info.DirectoryPath
+            ' The program's folder ends with a backslash only at a drive root, so "D:\" stays as it is and
             ' "C:\Kit" becomes "C:\Kit\".
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
             sAccRuntime = sApplPfad + "Setup\AccessRuntime\AccessRuntime-2013_x86_de-de.exe"
@@ -49,7 +49,7 @@ Public Class frmStart
     Private Sub cmdQPR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQPR.Click
         'TORVILIO-QPR-Programm installieren
         Try
-            sApplPfad = CurDir()
+            sApplPfad = My.Application.Info.DirectoryPath
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
             sAccRuntime = sApplPfad + "Setup\TORVILIO-QPR-Setup\setup.exe"
 
@@ -71,13 +71,13 @@ Public Class frmStart
     End Sub
 
     ''' <summary>
-    ''' Each install button is enabled only when its Setup subfolder exists under the working
-    ''' directory. The installer file itself is only checked when the button is clicked.
+    ''' Each install button is enabled only when its Setup subfolder exists under the folder of
+    ''' this program. The installer file itself is only checked when the button is clicked.
     ''' </summary>
     Private Sub frmSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' CurDir is the process working directory, not necessarily the folder of this program, so
-        ' every Setup path depends on how the program was started.
-        sApplPfad = CurDir()
+        ' The folder of this program, not the working directory, so every Setup path is the same
+        ' however the program was started.
+        sApplPfad = My.Application.Info.DirectoryPath
         If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
 
         'Verzeichnis Adobe Reader 5.05d existiert ?
@@ -108,7 +108,7 @@ Public Class frmStart
     Private Sub cmdAdobe5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdobe5.Click
         'Adobe Reader 5.05d von CD-Rom installieren
         Try
-            sApplPfad = CurDir()
+            sApplPfad = My.Application.Info.DirectoryPath
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
             sAccRuntime = sApplPfad + "Setup\AcrobatReader505d\RP505DEU.EXE"
 

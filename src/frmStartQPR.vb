@@ -33,10 +33,9 @@ Public Class frmStartQPR
         Try
             ' Hauptprogramm TORVILIO-QPR installieren
 
-            sApplPfad = CurDir()
-            ' CurDir is the working directory, not necessarily this program's folder. A drive root
-            ' like "D:\" already ends in a backslash; "D:\Inst" gets one, giving
-            ' "D:\Inst\Setup\...".
+            sApplPfad = My.Application.Info.DirectoryPath
+            ' The folder of this program, whatever the working directory. A drive root like "D:\"
+            ' already ends in a backslash; "D:\Inst" gets one, giving "D:\Inst\Setup\...".
             If VB.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad & "\"
             sAccRuntime = sApplPfad & "Setup\TORVILIO-QPR-Setup\setup.exe"
 

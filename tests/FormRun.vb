@@ -2,17 +2,23 @@
 ''' Working folders and button clicks for the form tests, as a user starts and presses them.
 ''' </summary>
 Module FormRun
-    ''' <summary>The stand-in kit: stubs/ with its Setup folders.</summary>
-    Function StubsFolder() As String
-        Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
+    ''' <summary>The program's folder, where the test build puts the Setup folders of stubs/.</summary>
+    Function ProgramFolder() As String
+        Return Path.GetDirectoryName(GetType(frmStart).Assembly.Location)
     End Function
 
-    ''' <summary>A new folder that holds only an empty Setup\AccessRuntime.</summary>
-    Function RuntimeOnlyFolder() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(Path.Combine(folder, "Setup", "AccessRuntime"))
-        Return folder
-    End Function
+    ''' <summary>Runs the test with only an empty Setup\AccessRuntime beside the program.</summary>
+    Sub WithRuntimeOnly(test As Action)
+        Dim setup = Path.Combine(ProgramFolder(), "Setup")
+        Directory.Move(setup, setup & ".aside")
+        Try
+            Directory.CreateDirectory(Path.Combine(setup, "AccessRuntime"))
+            test()
+        Finally
+            Directory.Delete(setup, True)
+            Directory.Move(setup & ".aside", setup)
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Presses the button and returns the title of the error box it shows (closed by a timer), or
@@ -34,8 +40,9 @@ Module FormRun
         Return title
     End Function
 
-    Function Shown(formType As Type, folder As String) As Form
-        Environment.CurrentDirectory = folder
+    ''' <summary>Shows the form with a working folder other than the program's, as a shortcut may set it.</summary>
+    Function Shown(formType As Type) As Form
+        Environment.CurrentDirectory = Path.GetTempPath()
         Dim form = CType(Activator.CreateInstance(formType), Form)
         form.Show()
         Return form

@@ -1,9 +1,9 @@
 Public Class StartTests
-    ''' <summary>The built program, started from stubs/ as the README does, ends on "beenden".</summary>
+    ''' <summary>The built program, started from another folder, ends on "beenden".</summary>
     <Fact>
     Sub BeendenEndsTheProgram()
         Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LorveTec.exe") & """") With {
-            .WorkingDirectory = StubsFolder(), .UseShellExecute = False}
+            .WorkingDirectory = Path.GetTempPath(), .UseShellExecute = False}
         start.EnvironmentVariables("MONO_IOMAP") = "all"
         ' Under Mono the windows that other tests closed leave the screen only when this process
         ' runs its messages; until then xdotool would find one of them by the same name.
