@@ -102,7 +102,7 @@ Public Class frmStart
         End If
 
         'Bildschirm Auflösung abfragen
-        lblBildschirm.Text = "(aktuell: " + System.Windows.Forms.SystemInformation.MaxWindowTrackSize.ToString + " )"
+        lblBildschirm.Text = "(aktuell: " + System.Windows.Forms.SystemInformation.PrimaryMonitorSize.ToString + " )"
     End Sub
 
     Private Sub cmdAdobe5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdobe5.Click

@@ -47,7 +47,7 @@ Public Class ButtonTests
                     Assert.Equal(adobe5, form.Controls("cmdAdobe5").Enabled)
                     Assert.Equal(runtime, form.Controls("cmdRuntime").Enabled)
                     Assert.Equal(qpr, form.Controls("cmdQPR").Enabled)
-                    Assert.Equal("(aktuell: " & SystemInformation.MaxWindowTrackSize.ToString & " )", form.Controls("lblBildschirm").Text)
+                    Assert.Equal("(aktuell: " & SystemInformation.PrimaryMonitorSize.ToString & " )", form.Controls("lblBildschirm").Text)
                 End Using
             End Sub
         If runtimeOnly Then WithRuntimeOnly(check) Else check()
