@@ -29,7 +29,7 @@ Public Class frmStart
         'Microsoft AccessRuntime 2013 (32-bit) installieren
         Try
             sApplPfad = My.Application.Info.DirectoryPath
-            ' The program's folder ends with a backslash only at a drive root, so "D:\" stays as it is and
+            ' The folder ends with a backslash only at a drive root, so "D:\" stays as it is and
             ' "C:\Kit" becomes "C:\Kit\".
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
             sAccRuntime = sApplPfad + "Setup\AccessRuntime\AccessRuntime-2013_x86_de-de.exe"

@@ -2,7 +2,7 @@ Public Class StartTests
     ''' <summary>The built program, started from another folder, ends on "beenden".</summary>
     <Fact>
     Sub BeendenEndsTheProgram()
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LorveTec.exe") & """") With {
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(ProgramFolder(), "LorveTec.exe") & """") With {
             .WorkingDirectory = Path.GetTempPath(), .UseShellExecute = False}
         start.EnvironmentVariables("MONO_IOMAP") = "all"
         ' Under Mono the windows that other tests closed leave the screen only when this process
