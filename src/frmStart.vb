@@ -9,9 +9,9 @@ Public Class frmStart
     '***************************************************************************************
     Public sApplPfad As String
     ''' <summary>
-    ''' Holds the path of whichever installer was started last, not only the runtime's.
+    ''' Holds the path of whichever installer was started last.
     ''' </summary>
-    Public sAccRuntime As String
+    Public sSetupPfad As String
 
     Private Sub cmdAdobeReader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdobeReader.Click
         'download Adobe Reader 
@@ -32,11 +32,11 @@ Public Class frmStart
             ' The folder ends with a backslash only at a drive root, so "D:\" stays as it is and
             ' "C:\Kit" becomes "C:\Kit\".
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
-            sAccRuntime = sApplPfad + "Setup\AccessRuntime\AccessRuntime-2013_x86_de-de.exe"
+            sSetupPfad = sApplPfad + "Setup\AccessRuntime\AccessRuntime-2013_x86_de-de.exe"
 
             ' Start returns as soon as the installer is launched, so the check mark means started,
             ' not finished. A missing file throws before the mark is shown.
-            System.Diagnostics.Process.Start(sAccRuntime)
+            System.Diagnostics.Process.Start(sSetupPfad)
 
             lblRuntimeSetup.Visible = True
         Catch ex As Exception
@@ -51,9 +51,9 @@ Public Class frmStart
         Try
             sApplPfad = My.Application.Info.DirectoryPath
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
-            sAccRuntime = sApplPfad + "Setup\TORVILIO-QPR-Setup\setup.exe"
+            sSetupPfad = sApplPfad + "Setup\TORVILIO-QPR-Setup\setup.exe"
 
-            System.Diagnostics.Process.Start(sAccRuntime)
+            System.Diagnostics.Process.Start(sSetupPfad)
 
             lblQPRSetup.Visible = True
         Catch ex As Exception
@@ -110,9 +110,9 @@ Public Class frmStart
         Try
             sApplPfad = My.Application.Info.DirectoryPath
             If Microsoft.VisualBasic.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad + "\"
-            sAccRuntime = sApplPfad + "Setup\AcrobatReader505d\RP505DEU.EXE"
+            sSetupPfad = sApplPfad + "Setup\AcrobatReader505d\RP505DEU.EXE"
 
-            System.Diagnostics.Process.Start(sAccRuntime)
+            System.Diagnostics.Process.Start(sSetupPfad)
 
             lblAdobeSetup.Visible = True
         Catch ex As Exception

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 
 Public Class frmStartQPR
     Public sApplPfad As String           ' aktuelle Applikation Pfad
-    Public sAccRuntime As String         ' aktuelle verzeichnis mit Installationdatei
+    Public sSetupPfad As String          ' aktuelle verzeichnis mit Installationdatei
 
     Private Sub cmdAdobeReader_Click(sender As Object, e As EventArgs) Handles cmdAdobeReader.Click
         Try
@@ -37,9 +37,9 @@ Public Class frmStartQPR
             ' The folder of this program, whatever the working directory. A drive root like "D:\"
             ' already ends in a backslash; "D:\Inst" gets one, giving "D:\Inst\Setup\...".
             If VB.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad & "\"
-            sAccRuntime = sApplPfad & "Setup\TORVILIO-QPR-Setup\setup.exe"
+            sSetupPfad = sApplPfad & "Setup\TORVILIO-QPR-Setup\setup.exe"
 
-            Process.Start(sAccRuntime)
+            Process.Start(sSetupPfad)
 
             ' The tick appears only if Process.Start did not throw; a missing setup.exe raises an
             ' exception and ends up in the Catch.

@@ -8,7 +8,7 @@ Public Class ButtonTests
         Using form = Shown(formType)
             Assert.Null(Press(form, button))
             Assert.True(form.Controls(tick).Visible)
-            Assert.Equal(ProgramFolder() & "\" & setup, CObj(form).sAccRuntime)
+            Assert.Equal(ProgramFolder() & "\" & setup, CObj(form).sSetupPfad)
         End Using
     End Sub
 
