@@ -21,7 +21,7 @@ Public Class frmStart
             System.Diagnostics.Process.Start("http://www.adobe.de")
             lblAdobeOnline.Visible = True
         Catch ex As Exception
-            MsgBox("Die Internetverbindung zu:" + Chr(13) + Chr(10) + "www.adobe.dekann nicht hergestellt werden!", MsgBoxStyle.Critical, "TORVILIO-QPR-Setup: Fehler")
+            MsgBox("Die Internetverbindung zu:" + vbCrLf + "www.adobe.dekann nicht hergestellt werden!", MsgBoxStyle.Critical, "TORVILIO-QPR-Setup: Fehler")
         End Try
     End Sub
 
@@ -40,8 +40,8 @@ Public Class frmStart
 
             lblRuntimeSetup.Visible = True
         Catch ex As Exception
-            MsgBox("Die Installationsdateien für das Programm:" + Chr(13) + Chr(10) + _
-                   "Microsoft Access Runtime" + Chr(13) + Chr(10) + _
+            MsgBox("Die Installationsdateien für das Programm:" + vbCrLf + _
+                   "Microsoft Access Runtime" + vbCrLf + _
                    "können nicht gefunden werden!", MsgBoxStyle.Critical, "TORVILIO-QPR-Setup: Fehler")
         End Try
     End Sub
@@ -57,8 +57,8 @@ Public Class frmStart
 
             lblQPRSetup.Visible = True
         Catch ex As Exception
-            MsgBox("Die Installationsdateien für das Programm:" + Chr(13) + Chr(10) + _
-                   "TORVILIO-QPR" + Chr(13) + Chr(10) + _
+            MsgBox("Die Installationsdateien für das Programm:" + vbCrLf + _
+                   "TORVILIO-QPR" + vbCrLf + _
                    "können nicht gefunden werden!", MsgBoxStyle.Critical, "TORVILIO-QPR-Setup: Fehler")
         End Try
     End Sub
@@ -116,9 +116,9 @@ Public Class frmStart
 
             lblAdobeSetup.Visible = True
         Catch ex As Exception
-            MsgBox("Die Installationsdateien für das Programm:" + Chr(13) + Chr(10) + _
-                   "Adobe Reader 5" + Chr(13) + Chr(10) + _
-                   "nkönnen nicht gefunden werden!" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + _
+            MsgBox("Die Installationsdateien für das Programm:" + vbCrLf + _
+                   "Adobe Reader 5" + vbCrLf + _
+                   "nkönnen nicht gefunden werden!" + vbCrLf + vbCrLf + _
                    "Adobe Reader 5 ist nicht auf der online Demo-Version verfügbar!", MsgBoxStyle.Critical, "TORVILIO-QPR-Setup: Fehler")
         End Try
     End Sub
